@@ -17,8 +17,8 @@ Partial Public Class MainForm
         Me.SetPictureBox3(New System.Windows.Forms.PictureBox)
         Me.SetLabel1(New System.Windows.Forms.Label)
         Me.SetPanel2(New System.Windows.Forms.Panel)
-        Me.set_Button12(New System.Windows.Forms.Button)
-        Me.set_NewsLine(New System.Windows.Forms.LinkLabel)
+        Me.Button12 = New System.Windows.Forms.Button
+        Me.newsline = New System.Windows.Forms.LinkLabel
         Me.SetLinkLabel1(New System.Windows.Forms.LinkLabel)
         Me.SetLabel14(New System.Windows.Forms.Label)
         Me.SetPictureBox4(New System.Windows.Forms.PictureBox)
@@ -72,24 +72,24 @@ Partial Public Class MainForm
         Me.SetLabel21(New System.Windows.Forms.Label)
         Me.SetButton11(New System.Windows.Forms.Button)
         Me.SetLabel20(New System.Windows.Forms.Label)
-        Me.set_PanelSettings(New System.Windows.Forms.Panel)
-        Me.set_PanelNavigatorMain(New System.Windows.Forms.Panel)
-        Me.set_PanelNavigatorSide1(New System.Windows.Forms.Panel)
-        Me.set_LinkLabel4(New System.Windows.Forms.LinkLabel)
-        Me.set_CheckBox9(New System.Windows.Forms.CheckBox)
-        Me.set_CheckBox6(New System.Windows.Forms.CheckBox)
-        Me.set_CheckBox4(New System.Windows.Forms.CheckBox)
-        Me.set_CheckBox3(New System.Windows.Forms.CheckBox)
-        Me.set_CheckBox2(New System.Windows.Forms.CheckBox)
-        Me.set_Label28(New System.Windows.Forms.Label)
-        Me.set_CheckBox5(New System.Windows.Forms.CheckBox)
-        Me.set_PanelNavigatorSide2(New System.Windows.Forms.Panel)
-        Me.set_CheckBox10(New System.Windows.Forms.CheckBox)
-        Me.set_LinkLabel3(New System.Windows.Forms.LinkLabel)
-        Me.set_LinkLabel2(New System.Windows.Forms.LinkLabel)
-        Me.set_Label29(New System.Windows.Forms.Label)
-        Me.set_CheckBox8(New System.Windows.Forms.CheckBox)
-        Me.set_PanelNavigatorSide3(New System.Windows.Forms.Panel)
+        Me.Panel_Settings = New System.Windows.Forms.Panel
+        Me.PanelNavigatorMain = New System.Windows.Forms.Panel
+        Me.PanelNavigatorSide1 = New System.Windows.Forms.Panel
+        Me.LinkLabel4 = New System.Windows.Forms.LinkLabel
+        Me.CheckBox9 = New System.Windows.Forms.CheckBox
+        Me.CheckBox6 = New System.Windows.Forms.CheckBox
+        Me.CheckBox4 = New System.Windows.Forms.CheckBox
+        Me.CheckBox3 = New System.Windows.Forms.CheckBox
+        Me.CheckBox2 = New System.Windows.Forms.CheckBox
+        Me.Label28 = New System.Windows.Forms.Label
+        Me.CheckBox5 = New System.Windows.Forms.CheckBox
+        Me.PanelNavigatorSide2 = New System.Windows.Forms.Panel
+        Me.CheckBox10 = New System.Windows.Forms.CheckBox
+        Me.LinkLabel3 = New System.Windows.Forms.LinkLabel
+        Me.LinkLabel2 = New System.Windows.Forms.LinkLabel
+        Me.Label29 = New System.Windows.Forms.Label
+        Me.CheckBox8 = New System.Windows.Forms.CheckBox
+        Me.PanelNavigatorSide3 = New System.Windows.Forms.Panel
         ' SuspendLayout on each container stops a layout pass from running after every Location,
         ' Size or Controls.Add change below. Each call is matched by a ResumeLayout at the end,
         ' and a container without its match would stay suspended.
@@ -110,10 +110,10 @@ Partial Public Class MainForm
         Me.GetPanel11().SuspendLayout()
         Me.GetPanel12().SuspendLayout()
         Me.GetPanel13().SuspendLayout()
-        Me.get_PanelSettings().SuspendLayout()
-        Me.get_PanelNavigatorSide1().SuspendLayout()
-        Me.get_PanelNavigatorSide2().SuspendLayout()
-        Me.get_PanelNavigatorSide3().SuspendLayout()
+        Me.Panel_Settings.SuspendLayout()
+        Me.PanelNavigatorSide1.SuspendLayout()
+        Me.PanelNavigatorSide2.SuspendLayout()
+        Me.PanelNavigatorSide3.SuspendLayout()
         ' The form is suspended last, so adding the thirteen top-level panels further down does
         ' not lay out the form once per panel.
         Me.SuspendLayout()
@@ -188,7 +188,7 @@ Partial Public Class MainForm
         ' Panel2 is the only top-level control placed inside the client area. It spans 2–702
         ' horizontally and 12–537 vertically, both within 730x554, so it is the page that shows
         ' when the form first appears.
-        Me.GetPanel2().Controls.Add(Me.get_Button12())
+        Me.GetPanel2().Controls.Add(Me.Button12)
         Me.GetPanel2().Controls.Add(Me.GetLinkLabel2())
         Me.GetPanel2().Controls.Add(Me.GetLinkLabel1())
         Me.GetPanel2().Controls.Add(Me.GetLabel14())
@@ -211,15 +211,15 @@ Partial Public Class MainForm
         ' 6-pixel gaps (74+180+6 = 260, 260+180+6 = 446), and the row ends at 626, leaving
         ' 74-pixel margins on both sides. Changing one width means shifting the others to keep the
         ' row centered.
-        Me.get_Button12().Location = New System.Drawing.Point(260, 398)
-        Me.get_Button12().Name = AppInfo.AppPaths.gq()
-        Me.get_Button12().Size = New System.Drawing.Size(180, 38)
+        Me.Button12.Location = New System.Drawing.Point(260, 398)
+        Me.Button12.Name = AppInfo.AppPaths.gq()
+        Me.Button12.Size = New System.Drawing.Size(180, 38)
         ' Tab order among the focusable controls on Panel2 follows TabIndex: Button1 (2), Button6
         ' (9), LinkLabel1 (16), then this middle button (19). Keyboard focus therefore reaches it
         ' last, even though it sits between the other two buttons.
-        Me.get_Button12().TabIndex = 19
-        Me.get_Button12().Text = AppInfo.AppPaths.gR()
-        Me.get_Button12().UseVisualStyleBackColor = True
+        Me.Button12.TabIndex = 19
+        Me.Button12.Text = AppInfo.AppPaths.gR()
+        Me.Button12.UseVisualStyleBackColor = True
 
         Me.GetLinkLabel2().Font = New System.Drawing.Font(AppInfo.AppPaths.g(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.GetLinkLabel2().Location = New System.Drawing.Point(1, 20)
@@ -752,186 +752,186 @@ Partial Public Class MainForm
 
         ' PanelSettings holds PanelNavigatorMain as a column at its left edge. The column is 176
         ' wide, leaving 524 pixels of the 700-wide page beside it (700 − 176).
-        Me.get_PanelSettings().Controls.Add(Me.get_PanelNavigatorMain())
-        Me.get_PanelSettings().Location = New System.Drawing.Point(321, 580)
-        Me.get_PanelSettings().Name = AppInfo.AppPaths.HO()
-        Me.get_PanelSettings().Size = New System.Drawing.Size(700, 525)
-        Me.get_PanelSettings().TabIndex = 6
+        Me.Panel_Settings.Controls.Add(Me.PanelNavigatorMain)
+        Me.Panel_Settings.Location = New System.Drawing.Point(321, 580)
+        Me.Panel_Settings.Name = AppInfo.AppPaths.HO()
+        Me.Panel_Settings.Size = New System.Drawing.Size(700, 525)
+        Me.Panel_Settings.TabIndex = 6
 
         ' The column is 436 high, which leaves 89 pixels of the 525-pixel page below it (525 −
         ' 436).
-        Me.get_PanelNavigatorMain().BackColor = System.Drawing.Color.FromArgb(192, 255, 255)
-        Me.get_PanelNavigatorMain().Location = New System.Drawing.Point(0, 0)
-        Me.get_PanelNavigatorMain().Name = AppInfo.AppPaths.Ho()
-        Me.get_PanelNavigatorMain().Size = New System.Drawing.Size(176, 436)
-        Me.get_PanelNavigatorMain().TabIndex = 30
+        Me.PanelNavigatorMain.BackColor = System.Drawing.Color.FromArgb(192, 255, 255)
+        Me.PanelNavigatorMain.Location = New System.Drawing.Point(0, 0)
+        Me.PanelNavigatorMain.Name = AppInfo.AppPaths.Ho()
+        Me.PanelNavigatorMain.Size = New System.Drawing.Size(176, 436)
+        Me.PanelNavigatorMain.TabIndex = 30
 
         ' PanelNavigatorSide1 lays out rows 25 pixels apart at y 35, 60, 85, 110, 135 and 160.
         ' Top-level items sit at x 35, and the sub-items CheckBox3 and LinkLabel4 are indented 30
         ' pixels to x 65.
-        Me.get_PanelNavigatorSide1().Controls.Add(Me.get_LinkLabel4())
-        Me.get_PanelNavigatorSide1().Controls.Add(Me.get_CheckBox9())
-        Me.get_PanelNavigatorSide1().Controls.Add(Me.get_CheckBox6())
-        Me.get_PanelNavigatorSide1().Controls.Add(Me.get_CheckBox4())
-        Me.get_PanelNavigatorSide1().Controls.Add(Me.get_CheckBox3())
-        Me.get_PanelNavigatorSide1().Controls.Add(Me.get_CheckBox2())
+        Me.PanelNavigatorSide1.Controls.Add(Me.LinkLabel4)
+        Me.PanelNavigatorSide1.Controls.Add(Me.CheckBox9)
+        Me.PanelNavigatorSide1.Controls.Add(Me.CheckBox6)
+        Me.PanelNavigatorSide1.Controls.Add(Me.CheckBox4)
+        Me.PanelNavigatorSide1.Controls.Add(Me.CheckBox3)
+        Me.PanelNavigatorSide1.Controls.Add(Me.CheckBox2)
         ' At x 1214 this panel lies right of the 730-wide client area. Side2 at x 1320 and Side3
         ' at x 1087 are off to the right as well, so none of the three side panels shows at these
         ' positions.
-        Me.get_PanelNavigatorSide1().Location = New System.Drawing.Point(1214, 72)
-        Me.get_PanelNavigatorSide1().Name = AppInfo.AppPaths.HP()
+        Me.PanelNavigatorSide1.Location = New System.Drawing.Point(1214, 72)
+        Me.PanelNavigatorSide1.Name = AppInfo.AppPaths.HP()
         ' Each side panel is 525x525, the same height as a page panel.
-        Me.get_PanelNavigatorSide1().Size = New System.Drawing.Size(525, 525)
-        Me.get_PanelNavigatorSide1().TabIndex = 7
+        Me.PanelNavigatorSide1.Size = New System.Drawing.Size(525, 525)
+        Me.PanelNavigatorSide1.TabIndex = 7
 
-        Me.get_LinkLabel4().AutoSize = True
-        Me.get_LinkLabel4().Font = New System.Drawing.Font(AppInfo.AppPaths.FA(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.get_LinkLabel4().Location = New System.Drawing.Point(65, 160)
-        Me.get_LinkLabel4().Name = AppInfo.AppPaths.Fx()
-        Me.get_LinkLabel4().Size = New System.Drawing.Size(115, 14)
-        Me.get_LinkLabel4().TabIndex = 12
-        Me.get_LinkLabel4().TabStop = True
-        Me.get_LinkLabel4().Text = AppInfo.AppPaths.Hp()
+        Me.LinkLabel4.AutoSize = True
+        Me.LinkLabel4.Font = New System.Drawing.Font(AppInfo.AppPaths.FA(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.LinkLabel4.Location = New System.Drawing.Point(65, 160)
+        Me.LinkLabel4.Name = AppInfo.AppPaths.Fx()
+        Me.LinkLabel4.Size = New System.Drawing.Size(115, 14)
+        Me.LinkLabel4.TabIndex = 12
+        Me.LinkLabel4.TabStop = True
+        Me.LinkLabel4.Text = AppInfo.AppPaths.Hp()
 
         ' On the auto-sized check boxes, the recorded widths are replaced by measured text widths.
         ' The layout fixes only each left edge and the 25-pixel row pitch, so a long stored text
         ' can run past the panel's right edge at 525 but never into the next row.
-        Me.get_CheckBox9().AutoSize = True
-        Me.get_CheckBox9().Font = New System.Drawing.Font(AppInfo.AppPaths.FA(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.get_CheckBox9().Location = New System.Drawing.Point(35, 135)
-        Me.get_CheckBox9().Name = AppInfo.AppPaths.HQ()
-        Me.get_CheckBox9().Size = New System.Drawing.Size(201, 18)
-        Me.get_CheckBox9().TabIndex = 8
-        Me.get_CheckBox9().Text = AppInfo.AppPaths.Hq()
-        Me.get_CheckBox9().UseVisualStyleBackColor = True
+        Me.CheckBox9.AutoSize = True
+        Me.CheckBox9.Font = New System.Drawing.Font(AppInfo.AppPaths.FA(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.CheckBox9.Location = New System.Drawing.Point(35, 135)
+        Me.CheckBox9.Name = AppInfo.AppPaths.HQ()
+        Me.CheckBox9.Size = New System.Drawing.Size(201, 18)
+        Me.CheckBox9.TabIndex = 8
+        Me.CheckBox9.Text = AppInfo.AppPaths.Hq()
+        Me.CheckBox9.UseVisualStyleBackColor = True
 
-        Me.get_CheckBox6().AutoSize = True
-        Me.get_CheckBox6().Font = New System.Drawing.Font(AppInfo.AppPaths.FA(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.CheckBox6.AutoSize = True
+        Me.CheckBox6.Font = New System.Drawing.Font(AppInfo.AppPaths.FA(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         ' Tab order in Side1 follows the rows from top to bottom: CheckBox2 (2), CheckBox3 (3),
         ' CheckBox4 (4), CheckBox6 (7), CheckBox9 (8), then LinkLabel4 (12). A new row needs an
         ' index that keeps this sequence.
-        Me.get_CheckBox6().Location = New System.Drawing.Point(35, 110)
-        Me.get_CheckBox6().Name = AppInfo.AppPaths.HR()
-        Me.get_CheckBox6().Size = New System.Drawing.Size(125, 18)
-        Me.get_CheckBox6().TabIndex = 7
-        Me.get_CheckBox6().Text = AppInfo.AppPaths.Hr()
-        Me.get_CheckBox6().UseVisualStyleBackColor = True
+        Me.CheckBox6.Location = New System.Drawing.Point(35, 110)
+        Me.CheckBox6.Name = AppInfo.AppPaths.HR()
+        Me.CheckBox6.Size = New System.Drawing.Size(125, 18)
+        Me.CheckBox6.TabIndex = 7
+        Me.CheckBox6.Text = AppInfo.AppPaths.Hr()
+        Me.CheckBox6.UseVisualStyleBackColor = True
 
-        Me.get_CheckBox4().AutoSize = True
-        Me.get_CheckBox4().Font = New System.Drawing.Font(AppInfo.AppPaths.FA(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.get_CheckBox4().Location = New System.Drawing.Point(35, 85)
-        Me.get_CheckBox4().Name = AppInfo.AppPaths.HS()
-        Me.get_CheckBox4().Size = New System.Drawing.Size(167, 18)
-        Me.get_CheckBox4().TabIndex = 4
-        Me.get_CheckBox4().Text = AppInfo.AppPaths.Hs()
-        Me.get_CheckBox4().UseVisualStyleBackColor = True
+        Me.CheckBox4.AutoSize = True
+        Me.CheckBox4.Font = New System.Drawing.Font(AppInfo.AppPaths.FA(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.CheckBox4.Location = New System.Drawing.Point(35, 85)
+        Me.CheckBox4.Name = AppInfo.AppPaths.HS()
+        Me.CheckBox4.Size = New System.Drawing.Size(167, 18)
+        Me.CheckBox4.TabIndex = 4
+        Me.CheckBox4.Text = AppInfo.AppPaths.Hs()
+        Me.CheckBox4.UseVisualStyleBackColor = True
 
-        Me.get_CheckBox3().AutoSize = True
-        Me.get_CheckBox3().Font = New System.Drawing.Font(AppInfo.AppPaths.FA(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.get_CheckBox3().Location = New System.Drawing.Point(65, 60)
-        Me.get_CheckBox3().Name = AppInfo.AppPaths.HT()
-        Me.get_CheckBox3().Size = New System.Drawing.Size(150, 18)
-        Me.get_CheckBox3().TabIndex = 3
-        Me.get_CheckBox3().Text = AppInfo.AppPaths.Ht()
-        Me.get_CheckBox3().UseVisualStyleBackColor = True
+        Me.CheckBox3.AutoSize = True
+        Me.CheckBox3.Font = New System.Drawing.Font(AppInfo.AppPaths.FA(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.CheckBox3.Location = New System.Drawing.Point(65, 60)
+        Me.CheckBox3.Name = AppInfo.AppPaths.HT()
+        Me.CheckBox3.Size = New System.Drawing.Size(150, 18)
+        Me.CheckBox3.TabIndex = 3
+        Me.CheckBox3.Text = AppInfo.AppPaths.Ht()
+        Me.CheckBox3.UseVisualStyleBackColor = True
 
-        Me.get_CheckBox2().AutoSize = True
-        Me.get_CheckBox2().Font = New System.Drawing.Font(AppInfo.AppPaths.FA(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.get_CheckBox2().Location = New System.Drawing.Point(35, 35)
-        Me.get_CheckBox2().Name = AppInfo.AppPaths.GF()
-        Me.get_CheckBox2().Size = New System.Drawing.Size(154, 18)
-        Me.get_CheckBox2().TabIndex = 2
-        Me.get_CheckBox2().Text = AppInfo.AppPaths.HU()
-        Me.get_CheckBox2().UseVisualStyleBackColor = True
+        Me.CheckBox2.AutoSize = True
+        Me.CheckBox2.Font = New System.Drawing.Font(AppInfo.AppPaths.FA(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.CheckBox2.Location = New System.Drawing.Point(35, 35)
+        Me.CheckBox2.Name = AppInfo.AppPaths.GF()
+        Me.CheckBox2.Size = New System.Drawing.Size(154, 18)
+        Me.CheckBox2.TabIndex = 2
+        Me.CheckBox2.Text = AppInfo.AppPaths.HU()
+        Me.CheckBox2.UseVisualStyleBackColor = True
 
         ' Label28 and CheckBox5 are configured here but become children of PanelNavigatorSide3
         ' only through the Controls.Add calls further down. Where a control's properties are
         ' written does not decide its parent.
-        Me.get_Label28().AutoSize = True
-        Me.get_Label28().Font = New System.Drawing.Font(AppInfo.AppPaths.FA(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.Label28.AutoSize = True
+        Me.Label28.Font = New System.Drawing.Font(AppInfo.AppPaths.FA(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         ' Position (65, 60) is the indented second row on all three side panels: CheckBox3 uses it
         ' in Side1, Label29 in Side2 and Label28 in Side3.
-        Me.get_Label28().Location = New System.Drawing.Point(65, 60)
-        Me.get_Label28().Name = AppInfo.AppPaths.Hu()
-        Me.get_Label28().Size = New System.Drawing.Size(101, 14)
-        Me.get_Label28().TabIndex = 6
-        Me.get_Label28().Text = AppInfo.AppPaths.HV()
+        Me.Label28.Location = New System.Drawing.Point(65, 60)
+        Me.Label28.Name = AppInfo.AppPaths.Hu()
+        Me.Label28.Size = New System.Drawing.Size(101, 14)
+        Me.Label28.TabIndex = 6
+        Me.Label28.Text = AppInfo.AppPaths.HV()
 
-        Me.get_CheckBox5().AutoSize = True
-        Me.get_CheckBox5().Font = New System.Drawing.Font(AppInfo.AppPaths.FA(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.get_CheckBox5().Location = New System.Drawing.Point(35, 35)
-        Me.get_CheckBox5().Name = AppInfo.AppPaths.Hv()
-        Me.get_CheckBox5().Size = New System.Drawing.Size(127, 18)
-        Me.get_CheckBox5().TabIndex = 5
-        Me.get_CheckBox5().Text = AppInfo.AppPaths.HW()
-        Me.get_CheckBox5().UseVisualStyleBackColor = True
+        Me.CheckBox5.AutoSize = True
+        Me.CheckBox5.Font = New System.Drawing.Font(AppInfo.AppPaths.FA(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.CheckBox5.Location = New System.Drawing.Point(35, 35)
+        Me.CheckBox5.Name = AppInfo.AppPaths.Hv()
+        Me.CheckBox5.Size = New System.Drawing.Size(127, 18)
+        Me.CheckBox5.TabIndex = 5
+        Me.CheckBox5.Text = AppInfo.AppPaths.HW()
+        Me.CheckBox5.UseVisualStyleBackColor = True
 
         ' Side2 puts CheckBox8 in row 35, the indented Label29 and the two indented links in rows
         ' 60, 85 and 110, and CheckBox10 back at x 35 in row 135.
-        Me.get_PanelNavigatorSide2().Controls.Add(Me.get_CheckBox10())
-        Me.get_PanelNavigatorSide2().Controls.Add(Me.get_LinkLabel3())
-        Me.get_PanelNavigatorSide2().Controls.Add(Me.get_LinkLabel2())
-        Me.get_PanelNavigatorSide2().Controls.Add(Me.get_Label29())
-        Me.get_PanelNavigatorSide2().Controls.Add(Me.get_CheckBox8())
-        Me.get_PanelNavigatorSide2().Location = New System.Drawing.Point(1320, 12)
-        Me.get_PanelNavigatorSide2().Name = AppInfo.AppPaths.Hw()
-        Me.get_PanelNavigatorSide2().Size = New System.Drawing.Size(525, 525)
-        Me.get_PanelNavigatorSide2().TabIndex = 8
+        Me.PanelNavigatorSide2.Controls.Add(Me.CheckBox10)
+        Me.PanelNavigatorSide2.Controls.Add(Me.LinkLabel3)
+        Me.PanelNavigatorSide2.Controls.Add(Me.LinkLabel2)
+        Me.PanelNavigatorSide2.Controls.Add(Me.Label29)
+        Me.PanelNavigatorSide2.Controls.Add(Me.CheckBox8)
+        Me.PanelNavigatorSide2.Location = New System.Drawing.Point(1320, 12)
+        Me.PanelNavigatorSide2.Name = AppInfo.AppPaths.Hw()
+        Me.PanelNavigatorSide2.Size = New System.Drawing.Size(525, 525)
+        Me.PanelNavigatorSide2.TabIndex = 8
 
-        Me.get_CheckBox10().AutoSize = True
-        Me.get_CheckBox10().Font = New System.Drawing.Font(AppInfo.AppPaths.FA(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.get_CheckBox10().Location = New System.Drawing.Point(35, 135)
-        Me.get_CheckBox10().Name = AppInfo.AppPaths.HX()
-        Me.get_CheckBox10().Size = New System.Drawing.Size(194, 18)
+        Me.CheckBox10.AutoSize = True
+        Me.CheckBox10.Font = New System.Drawing.Font(AppInfo.AppPaths.FA(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.CheckBox10.Location = New System.Drawing.Point(35, 135)
+        Me.CheckBox10.Name = AppInfo.AppPaths.HX()
+        Me.CheckBox10.Size = New System.Drawing.Size(194, 18)
         ' Tab order in Side2 runs CheckBox8 (8), LinkLabel2 (10), LinkLabel3 (11), CheckBox10
         ' (12), matching the rows. Label29 (9) does not take focus, so Tab skips it.
-        Me.get_CheckBox10().TabIndex = 12
-        Me.get_CheckBox10().Text = AppInfo.AppPaths.Hx()
-        Me.get_CheckBox10().UseVisualStyleBackColor = True
+        Me.CheckBox10.TabIndex = 12
+        Me.CheckBox10.Text = AppInfo.AppPaths.Hx()
+        Me.CheckBox10.UseVisualStyleBackColor = True
 
-        Me.get_LinkLabel3().AutoSize = True
-        Me.get_LinkLabel3().Font = New System.Drawing.Font(AppInfo.AppPaths.FA(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.get_LinkLabel3().Location = New System.Drawing.Point(65, 110)
-        Me.get_LinkLabel3().Name = AppInfo.AppPaths.Fy()
-        Me.get_LinkLabel3().Size = New System.Drawing.Size(145, 14)
-        Me.get_LinkLabel3().TabIndex = 11
-        Me.get_LinkLabel3().TabStop = True
-        Me.get_LinkLabel3().Text = AppInfo.AppPaths.HY()
+        Me.LinkLabel3.AutoSize = True
+        Me.LinkLabel3.Font = New System.Drawing.Font(AppInfo.AppPaths.FA(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.LinkLabel3.Location = New System.Drawing.Point(65, 110)
+        Me.LinkLabel3.Name = AppInfo.AppPaths.Fy()
+        Me.LinkLabel3.Size = New System.Drawing.Size(145, 14)
+        Me.LinkLabel3.TabIndex = 11
+        Me.LinkLabel3.TabStop = True
+        Me.LinkLabel3.Text = AppInfo.AppPaths.HY()
 
-        Me.get_LinkLabel2().AutoSize = True
-        Me.get_LinkLabel2().Font = New System.Drawing.Font(AppInfo.AppPaths.FA(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.get_LinkLabel2().Location = New System.Drawing.Point(65, 85)
-        Me.get_LinkLabel2().Name = AppInfo.AppPaths.fd()
-        Me.get_LinkLabel2().Size = New System.Drawing.Size(123, 14)
-        Me.get_LinkLabel2().TabIndex = 10
-        Me.get_LinkLabel2().TabStop = True
-        Me.get_LinkLabel2().Text = AppInfo.AppPaths.Hy()
+        Me.LinkLabel2.AutoSize = True
+        Me.LinkLabel2.Font = New System.Drawing.Font(AppInfo.AppPaths.FA(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.LinkLabel2.Location = New System.Drawing.Point(65, 85)
+        Me.LinkLabel2.Name = AppInfo.AppPaths.fd()
+        Me.LinkLabel2.Size = New System.Drawing.Size(123, 14)
+        Me.LinkLabel2.TabIndex = 10
+        Me.LinkLabel2.TabStop = True
+        Me.LinkLabel2.Text = AppInfo.AppPaths.Hy()
 
-        Me.get_Label29().AutoSize = True
-        Me.get_Label29().Font = New System.Drawing.Font(AppInfo.AppPaths.FA(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.get_Label29().Location = New System.Drawing.Point(65, 60)
-        Me.get_Label29().Name = AppInfo.AppPaths.HZ()
-        Me.get_Label29().Size = New System.Drawing.Size(132, 14)
-        Me.get_Label29().TabIndex = 9
-        Me.get_Label29().Text = AppInfo.AppPaths.Hz()
+        Me.Label29.AutoSize = True
+        Me.Label29.Font = New System.Drawing.Font(AppInfo.AppPaths.FA(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.Label29.Location = New System.Drawing.Point(65, 60)
+        Me.Label29.Name = AppInfo.AppPaths.HZ()
+        Me.Label29.Size = New System.Drawing.Size(132, 14)
+        Me.Label29.TabIndex = 9
+        Me.Label29.Text = AppInfo.AppPaths.Hz()
 
-        Me.get_CheckBox8().AutoSize = True
-        Me.get_CheckBox8().Font = New System.Drawing.Font(AppInfo.AppPaths.FA(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.get_CheckBox8().Location = New System.Drawing.Point(35, 35)
-        Me.get_CheckBox8().Name = AppInfo.AppPaths.hA()
-        Me.get_CheckBox8().Size = New System.Drawing.Size(144, 18)
-        Me.get_CheckBox8().TabIndex = 8
-        Me.get_CheckBox8().Text = AppInfo.AppPaths.ha()
-        Me.get_CheckBox8().UseVisualStyleBackColor = True
+        Me.CheckBox8.AutoSize = True
+        Me.CheckBox8.Font = New System.Drawing.Font(AppInfo.AppPaths.FA(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.CheckBox8.Location = New System.Drawing.Point(35, 35)
+        Me.CheckBox8.Name = AppInfo.AppPaths.hA()
+        Me.CheckBox8.Size = New System.Drawing.Size(144, 18)
+        Me.CheckBox8.TabIndex = 8
+        Me.CheckBox8.Text = AppInfo.AppPaths.ha()
+        Me.CheckBox8.UseVisualStyleBackColor = True
 
         ' Side3 holds only CheckBox5 in the first row and Label28 indented beneath it, on the same
         ' grid as the other side panels.
-        Me.get_PanelNavigatorSide3().Controls.Add(Me.get_Label28())
-        Me.get_PanelNavigatorSide3().Controls.Add(Me.get_CheckBox5())
-        Me.get_PanelNavigatorSide3().Location = New System.Drawing.Point(1087, 232)
-        Me.get_PanelNavigatorSide3().Name = AppInfo.AppPaths.hB()
-        Me.get_PanelNavigatorSide3().Size = New System.Drawing.Size(525, 525)
-        Me.get_PanelNavigatorSide3().TabIndex = 9
+        Me.PanelNavigatorSide3.Controls.Add(Me.Label28)
+        Me.PanelNavigatorSide3.Controls.Add(Me.CheckBox5)
+        Me.PanelNavigatorSide3.Location = New System.Drawing.Point(1087, 232)
+        Me.PanelNavigatorSide3.Name = AppInfo.AppPaths.hB()
+        Me.PanelNavigatorSide3.Size = New System.Drawing.Size(525, 525)
+        Me.PanelNavigatorSide3.TabIndex = 9
 
         ' AutoScaleDimensions records a 6x13 average character size for the layout font. With
         ' AutoScaleMode Font, the form compares this with its current font and scales each
@@ -945,10 +945,10 @@ Partial Public Class MainForm
         ' Controls added earlier sit higher in the z-order: Side2 is frontmost and Panel5 is at
         ' the back. This order decides which panel draws on top if two are moved to overlap, and
         ' it breaks the TabIndex ties among the pages.
-        Me.Controls.Add(Me.get_PanelNavigatorSide2())
-        Me.Controls.Add(Me.get_PanelNavigatorSide1())
-        Me.Controls.Add(Me.get_PanelNavigatorSide3())
-        Me.Controls.Add(Me.get_PanelSettings())
+        Me.Controls.Add(Me.PanelNavigatorSide2)
+        Me.Controls.Add(Me.PanelNavigatorSide1)
+        Me.Controls.Add(Me.PanelNavigatorSide3)
+        Me.Controls.Add(Me.Panel_Settings)
         Me.Controls.Add(Me.GetPanel12())
         Me.Controls.Add(Me.GetPanel13())
         Me.Controls.Add(Me.GetPanel6())
@@ -998,13 +998,13 @@ Partial Public Class MainForm
         Me.GetPanel12().PerformLayout()
         Me.GetPanel13().ResumeLayout(False)
         Me.GetPanel13().PerformLayout()
-        Me.get_PanelSettings().ResumeLayout(False)
-        Me.get_PanelNavigatorSide1().ResumeLayout(False)
-        Me.get_PanelNavigatorSide1().PerformLayout()
-        Me.get_PanelNavigatorSide2().ResumeLayout(False)
-        Me.get_PanelNavigatorSide2().PerformLayout()
-        Me.get_PanelNavigatorSide3().ResumeLayout(False)
-        Me.get_PanelNavigatorSide3().PerformLayout()
+        Me.Panel_Settings.ResumeLayout(False)
+        Me.PanelNavigatorSide1.ResumeLayout(False)
+        Me.PanelNavigatorSide1.PerformLayout()
+        Me.PanelNavigatorSide2.ResumeLayout(False)
+        Me.PanelNavigatorSide2.PerformLayout()
+        Me.PanelNavigatorSide3.ResumeLayout(False)
+        Me.PanelNavigatorSide3.PerformLayout()
         ' The form resumes last, after all its children and again without an immediate pass, so
         ' its own layout runs the next time it is laid out, for example when it is shown.
         Me.ResumeLayout(False)
