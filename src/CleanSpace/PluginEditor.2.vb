@@ -33,11 +33,11 @@ Partial Public Class PluginEditor
     Friend WithEvents radioDELETE4 As System.Windows.Forms.RadioButton
     Friend WithEvents radioDELETE7 As System.Windows.Forms.RadioButton
 
-    Private Sub Button39_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button39_Click(sender As System.Object, e As System.EventArgs) Handles Button39.Click
         sysCore.panelHide(panelAddONDELETE, Me)
         sysCore.panelShow(panelCleaningOptions, Me)
     End Sub
-    Private Sub Button40_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button40_Click(sender As System.Object, e As System.EventArgs) Handles Button40.Click
         ' The last checked radio in this order sets the action; with none checked nothing is
         ' added.
         Dim todo As String = ""
@@ -107,39 +107,39 @@ Partial Public Class PluginEditor
             p5.Text = r5
         End If
     End Sub
-    Private Sub radioDELETE1_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub radioDELETE1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles radioDELETE1.CheckedChanged
         If radioDELETE1.Checked = True Then
             Me.showParameters("", "", "", "", "", "", "", "", "", "")
         End If
     End Sub
-    Private Sub radioDELETE2_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub radioDELETE2_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles radioDELETE2.CheckedChanged
         If radioDELETE2.Checked = True Then
             Me.showParameters("Which files to include? * means all", "Which files to exclude? Say: NONE or template", "", "", "", "*", "NONE", "", "", "")
         End If
     End Sub
-    Private Sub radioDELETE3_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub radioDELETE3_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles radioDELETE3.CheckedChanged
         If radioDELETE3.Checked = True Then
             ' The first row is prefilled with "Y" so that the folder and file filters stay in
             ' parameter positions two to five.
             Me.showParameters("n/a, leave Y for default", "Which FOLDERS to include? * means all", "Which FOLDERS to exclude? Say: NONE or template", "Which files to include? * means all", "Which files to exclude? Say: NONE or template", "Y", "*", "NONE", "*", "NONE")
         End If
     End Sub
-    Private Sub radioDELETE4_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub radioDELETE4_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles radioDELETE4.CheckedChanged
         If radioDELETE4.Checked = True Then
             Me.showParameters("", "", "", "", "", "", "", "", "", "")
         End If
     End Sub
-    Private Sub radioDELETE5_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub radioDELETE5_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles radioDELETE5.CheckedChanged
         If radioDELETE5.Checked = True Then
             Me.showParameters("Keys to include? ALL or NONE", "Keys to exclude? ALL or NONE", "", "", "", "ALL", "NONE", "", "", "")
         End If
     End Sub
-    Private Sub radioDELETE6_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub radioDELETE6_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles radioDELETE6.CheckedChanged
         If radioDELETE6.Checked = True Then
             Me.showParameters("Folders to include? ALL or NONE", "Folders to exclude? ALL or NONE", "Keys to include? ALL or NONE", "Keys to exclude? ALL or NONE", "", "ALL", "NONE", "ALL", "NONE", "")
         End If
     End Sub
-    Private Sub radioDELETE7_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub radioDELETE7_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles radioDELETE7.CheckedChanged
         If radioDELETE7.Checked = True Then
             ' The value box starts as "NULL" and not as an empty box. An empty box would be
             ' dropped from the action line.

@@ -183,7 +183,7 @@ Partial Public Class PluginEditor
                         titlesV &= "=" & title & "="
                         ' The icon must sit next to the .ini with the same base name. It is copied
                         ' under the UID, not the file name.
-                        File.Copy(fl.Replace(".ini", ".png"), pDir & "\" & uid & ".png")
+                        File.Copy(fl.Replace(".ini", ".png"), pDir & "\" & uid & ".png", True)
                         ' Each entry is written as "'uid' => 'value',". The title is inserted as
                         ' is.
                         wrHash.WriteLine("'" & uid & "' => '" & title & "',")
@@ -224,6 +224,49 @@ Partial Public Class PluginEditor
                 'Do not change
             End Try
         End If
+    End Sub
+
+    ' Refresh: the group titles of the plugin selected in the list
+    Private Sub Button27_Click(sender As System.Object, e As System.EventArgs) Handles Button27.Click
+        groupsBox.Items.Clear()
+        If programsList.SelectedIndex < 0 Then Exit Sub
+        Dim fl As String = fileListBox.Items(programsList.SelectedIndex)
+        Dim groupsCount As Integer = CInt(sysCore.readINI("GENERAL", "GROUPS-COUNT", fl, "0"))
+        For i As Integer = 1 To groupsCount
+            groupsBox.Items.Add(sysCore.readINI("GROUP-" & CStr(i), "TITLE", fl, ""))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A UID that no plugin in the plugins folder uses yet: one more than the highest numeric UID,
+    ''' in three digits at least.
+    ''' </summary>
+    Private Function newUID() As String
+        Dim highest As Integer = 0
+        For Each fl As String In IO.Directory.GetFiles(pluginsFolder)
+            If fl.EndsWith(".ini") Then
+                Dim uid As String = sysCore.readINI("GENERAL", "UID", fl, "")
+                If IsNumeric(uid) AndAlso CInt(uid) > highest Then highest = CInt(uid)
+            End If
+        Next
+        Return Format(highest + 1, "000")
+    End Function
+
+    Private Sub Button42_Click(sender As System.Object, e As System.EventArgs) Handles Button42.Click
+        TextBox15.Text = newUID()
+    End Sub
+
+    Private Sub Button43_Click(sender As System.Object, e As System.EventArgs) Handles Button43.Click
+        TextBox13.Text = newUID()
+    End Sub
+
+    ' Now: the revision in Unix time
+    Private Sub Button45_Click(sender As System.Object, e As System.EventArgs) Handles Button45.Click
+        TextBox20.Text = sysCore.getUnixTime(DateTime.UtcNow).ToString()
+    End Sub
+
+    Private Sub CheckBox8_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBox8.CheckedChanged
+        loadFilesIntoFileListBox()
     End Sub
 
 End Class
