@@ -41,6 +41,21 @@ Public Class ProcessingTests
         End Using
     End Sub
 
+    Private Sub Insert(ByVal db As String, ByVal table As String, ParamArray rows() As IList)
+        Using connection As New SQLiteConnection("Data Source=" & db & ";")
+            connection.Open()
+            For Each row As IList In rows
+                Using command As SQLiteCommand = connection.CreateCommand()
+                    command.CommandText = "INSERT INTO " & table & " VALUES (@v" & String.Join(", @v", Enumerable.Range(0, row.Count)) & ")"
+                    For i As Integer = 0 To row.Count - 1
+                        command.Parameters.AddWithValue("@v" & i, row(i))
+                    Next
+                    command.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+    End Sub
+
     Private Function Rows(ByVal db As String, ByVal query As String) As String
         Using connection As New SQLiteConnection("Data Source=" & db & ";")
             connection.Open()
@@ -59,8 +74,8 @@ Public Class ProcessingTests
         Touch("tree\sub\c.tmp")
         Touch("tree\sub\c.txt")
         Directory.CreateDirectory(Path.Combine(_dir, "tree\empty"))
-        Sql(Path.Combine(_dir, "cookies.sqlite"), "CREATE TABLE moz_cookies (host TEXT, name TEXT)",
-            "INSERT INTO moz_cookies VALUES ('ads.example', 'a'), ('keep.example', 'b')")
+        Sql(Path.Combine(_dir, "cookies.sqlite"), "CREATE TABLE moz_cookies (host TEXT, name TEXT)")
+        Insert(Path.Combine(_dir, "cookies.sqlite"), "moz_cookies", {"ads.example", "a"}, {"keep.example", "b"})
         File.WriteAllText(sysCore.getProgramSettingsDirectoryIn_AppDataRoaming() & "\cookie-keeper.txt", "keep.example")
         File.WriteAllLines(Path.Combine(_dir, "app.ini"), {"[Recent]", "File1=secret.txt"})
         Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(_regPath)
@@ -70,8 +85,9 @@ Public Class ProcessingTests
             key.CreateSubKey("tree\child").SetValue("v", "12345")
         End Using
         Sql(Path.Combine(_dir, "places.sqlite"), "CREATE TABLE moz_places (id INTEGER, url TEXT, favicon_id TEXT)",
-            "CREATE TABLE moz_bookmarks (id INTEGER, type INTEGER, fk INTEGER)",
-            "INSERT INTO moz_places VALUES (1, 'http://kept', '7'), (2, 'http://gone', '8')", "INSERT INTO moz_bookmarks VALUES (1, 1, 1)")
+            "CREATE TABLE moz_bookmarks (id INTEGER, type INTEGER, fk INTEGER)")
+        Insert(Path.Combine(_dir, "places.sqlite"), "moz_places", {1, "http://kept", "7"}, {2, "http://gone", "8"})
+        Insert(Path.Combine(_dir, "places.sqlite"), "moz_bookmarks", {1, 1, 1})
         Return GroupPlugin("FILE " & _dir & "\one.tmp",
                       "FOLDER Y * keep *.tmp NONE " & _dir & "\tree",
                       "SQLITE TABLE moz_cookies " & _dir & "\cookies.sqlite FF-COOKIE-MANAGER",
@@ -136,7 +152,8 @@ Public Class ProcessingTests
     <Fact>
     Public Sub CleaningRunsResetsFaviconsAndClosesPrograms()
         Dim places As String = Path.Combine(_dir, "places.sqlite")
-        Sql(places, "CREATE TABLE moz_places (id INTEGER, url TEXT, favicon_id TEXT)", "INSERT INTO moz_places VALUES (1, 'http://a', '7')")
+        Sql(places, "CREATE TABLE moz_places (id INTEGER, url TEXT, favicon_id TEXT)")
+        Insert(places, "moz_places", {1, "http://a", "7"})
         Dim sleeper As Process = Process.Start("sleep", "300")
         Processing.processingONDELETEpluginAll(True, Nothing, Nothing, GroupPlugin(
             "RFFI " & places, "RUN touch `" & Path.Combine(_dir, "ran") & " " & Path.Combine(_dir, "run") & "`", "CLOSE EXE NOASK sleep Sleeper", "RUN touch " & Path.Combine(_dir, "after")))
