@@ -29,24 +29,13 @@ Public Class ProcessingTests
         Return file
     End Function
 
-    Private Sub Sql(ByVal db As String, ParamArray statements() As String)
+    ''' <summary>Runs statement once with each row's values as @v0, @v1, …, or once without values when no row is given.</summary>
+    Private Sub Sql(ByVal db As String, ByVal statement As String, ParamArray rows() As IList)
         Using connection As New SQLiteConnection("Data Source=" & db & ";")
             connection.Open()
-            For Each statement As String In statements
+            For Each row As IList In If(rows.Length = 0, {New Object() {}}, rows)
                 Using command As SQLiteCommand = connection.CreateCommand()
                     command.CommandText = statement
-                    command.ExecuteNonQuery()
-                End Using
-            Next
-        End Using
-    End Sub
-
-    Private Sub Insert(ByVal db As String, ByVal table As String, ParamArray rows() As IList)
-        Using connection As New SQLiteConnection("Data Source=" & db & ";")
-            connection.Open()
-            For Each row As IList In rows
-                Using command As SQLiteCommand = connection.CreateCommand()
-                    command.CommandText = "INSERT INTO " & table & " VALUES (@v" & String.Join(", @v", Enumerable.Range(0, row.Count)) & ")"
                     For i As Integer = 0 To row.Count - 1
                         command.Parameters.AddWithValue("@v" & i, row(i))
                     Next
@@ -75,7 +64,7 @@ Public Class ProcessingTests
         Touch("tree\sub\c.txt")
         Directory.CreateDirectory(Path.Combine(_dir, "tree\empty"))
         Sql(Path.Combine(_dir, "cookies.sqlite"), "CREATE TABLE moz_cookies (host TEXT, name TEXT)")
-        Insert(Path.Combine(_dir, "cookies.sqlite"), "moz_cookies", {"ads.example", "a"}, {"keep.example", "b"})
+        Sql(Path.Combine(_dir, "cookies.sqlite"), "INSERT INTO moz_cookies VALUES (@v0, @v1)", {"ads.example", "a"}, {"keep.example", "b"})
         File.WriteAllText(sysCore.getProgramSettingsDirectoryIn_AppDataRoaming() & "\cookie-keeper.txt", "keep.example")
         File.WriteAllLines(Path.Combine(_dir, "app.ini"), {"[Recent]", "File1=secret.txt"})
         Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(_regPath)
@@ -84,10 +73,10 @@ Public Class ProcessingTests
             key.CreateSubKey("folder").SetValue("keepme", "y")
             key.CreateSubKey("tree\child").SetValue("v", "12345")
         End Using
-        Sql(Path.Combine(_dir, "places.sqlite"), "CREATE TABLE moz_places (id INTEGER, url TEXT, favicon_id TEXT)",
-            "CREATE TABLE moz_bookmarks (id INTEGER, type INTEGER, fk INTEGER)")
-        Insert(Path.Combine(_dir, "places.sqlite"), "moz_places", {1, "http://kept", "7"}, {2, "http://gone", "8"})
-        Insert(Path.Combine(_dir, "places.sqlite"), "moz_bookmarks", {1, 1, 1})
+        Sql(Path.Combine(_dir, "places.sqlite"), "CREATE TABLE moz_places (id INTEGER, url TEXT, favicon_id TEXT)")
+        Sql(Path.Combine(_dir, "places.sqlite"), "CREATE TABLE moz_bookmarks (id INTEGER, type INTEGER, fk INTEGER)")
+        Sql(Path.Combine(_dir, "places.sqlite"), "INSERT INTO moz_places VALUES (@v0, @v1, @v2)", {1, "http://kept", "7"}, {2, "http://gone", "8"})
+        Sql(Path.Combine(_dir, "places.sqlite"), "INSERT INTO moz_bookmarks VALUES (@v0, @v1, @v2)", {1, 1, 1})
         Return GroupPlugin("FILE " & _dir & "\one.tmp",
                       "FOLDER Y * keep *.tmp NONE " & _dir & "\tree",
                       "SQLITE TABLE moz_cookies " & _dir & "\cookies.sqlite FF-COOKIE-MANAGER",
@@ -153,7 +142,7 @@ Public Class ProcessingTests
     Public Sub CleaningRunsResetsFaviconsAndClosesPrograms()
         Dim places As String = Path.Combine(_dir, "places.sqlite")
         Sql(places, "CREATE TABLE moz_places (id INTEGER, url TEXT, favicon_id TEXT)")
-        Insert(places, "moz_places", {1, "http://a", "7"})
+        Sql(places, "INSERT INTO moz_places VALUES (@v0, @v1, @v2)", {1, "http://a", "7"})
         Dim sleeper As Process = Process.Start("sleep", "300")
         Processing.processingONDELETEpluginAll(True, Nothing, Nothing, GroupPlugin(
             "RFFI " & places, "RUN touch `" & Path.Combine(_dir, "ran") & " " & Path.Combine(_dir, "run") & "`", "CLOSE EXE NOASK sleep Sleeper", "RUN touch " & Path.Combine(_dir, "after")))
