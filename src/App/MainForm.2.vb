@@ -7,7 +7,7 @@ Partial Public Class MainForm
     ''' form setup does not walk each of the several hundred property assignments that follow.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeControls() Handles Me.FormClosing
+    Private Sub InitializeControls()
         ' Every control is created in this first block, before any property is set or any
         ' container is filled. Keep new controls here so each one exists before the first line
         ' below configures it or adds it to a parent.

@@ -152,12 +152,12 @@ Namespace App
         ''' arguments follow SHEmptyRecycleBin: an owner window handle, a root path, and flags that
         ''' control the confirmation, progress and sound behavior.
         ''' </summary>
-        Public Declare Auto Function EmptyRecycleBin Lib "shell32" Alias "SHEmptyRecycleBinA" (ByVal hwnd As Integer, ByRef rootPath As String, ByVal flags As Integer) As Long
+        Public Declare Ansi Function EmptyRecycleBin Lib "shell32" Alias "SHEmptyRecycleBinA" (ByVal hwnd As IntPtr, ByVal rootPath As String, ByVal flags As Integer) As Integer
         ''' <summary>
         ''' SHUpdateRecycleBinIcon asks the shell to refresh the Recycle Bin icon, for example after
         ''' it has been emptied.
         ''' </summary>
-        Public Declare Auto Function UpdateRecycleBinIcon Lib "shell32" Alias "SHUpdateRecycleBinIcon" () As Long
+        Public Declare Auto Function UpdateRecycleBinIcon Lib "shell32" Alias "SHUpdateRecycleBinIcon" () As Integer
 #End Region
 
         ''' <summary>

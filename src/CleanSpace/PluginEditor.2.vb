@@ -277,7 +277,7 @@ Partial Public Class PluginEditor
         ' Heading, blank and "NOTHING FOUND" lines have no " |", so clicks on them are ignored.
         If InStr(z, " |") > 0 Then
             Dim parts() As String = z.Split("|")
-            allDescriptions.SelectedIndex = parts(1)
+            allDescriptions.SelectedIndex = parts(parts.Length - 1)
             allDescriptionsItemSelected()
         End If
     End Sub

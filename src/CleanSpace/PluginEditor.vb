@@ -120,7 +120,7 @@ Partial Public Class PluginEditor
                 If Len(uid) > 0 Then
                     ' UIDs are kept as one "uid|" string. A repeated UID only warns, and that
                     ' plugin is still listed and exported.
-                    If uuids.IndexOf(uid & "|") = -1 Then
+                    If ("|" & uuids).IndexOf("|" & uid & "|") = -1 Then
                         uuids &= uid & "|"
                     Else
                         MsgBox("UID " & uid & vbNewLine & "Mentioned twice in the plugins! Das caput!" & vbNewLine & "First file " & fl & vbNewLine & "Second you should search... Sorry.", vbExclamation, JupiterSettings.softwareTitle)
@@ -164,7 +164,7 @@ Partial Public Class PluginEditor
                     ' section names, not just values.
                     Dim Reader As New IO.StreamReader(fl)
                     Dim SearchData As String = Reader.ReadToEnd
-                    Reader = Nothing
+                    Reader.Close()
                     If LCase(SearchData).IndexOf(LCase(searchBox2.Text)) = -1 Then
                         putToFileList = False
                     End If
@@ -184,9 +184,9 @@ Partial Public Class PluginEditor
                         ' The icon must sit next to the .ini with the same base name. It is copied
                         ' under the UID, not the file name.
                         File.Copy(fl.Replace(".ini", ".png"), pDir & "\" & uid & ".png", True)
-                        ' Each entry is written as "'uid' => 'value',". The title is inserted as
-                        ' is.
-                        wrHash.WriteLine("'" & uid & "' => '" & title & "',")
+                        ' Each entry is written as "'uid' => 'value',". Single quotes are removed
+                        ' from the title, as from the groups below.
+                        wrHash.WriteLine("'" & uid & "' => '" & title.Replace("'", "") & "',")
                         wrRevisions.WriteLine("'" & uid & "' => '" & sysCore.readINI("GENERAL", "REVISION", fl, "0") & "',")
                         Dim groups As String = ""
                         ' A GROUPS-COUNT of 0 skips this loop and exports an empty group list.
@@ -214,7 +214,7 @@ Partial Public Class PluginEditor
                 ' and any exception leaves the selection as it is.
                 Dim selected As String = sGet("SELECTED-PLUGIN", "")
                 If IsNumeric(selected) Then
-                    If Int(selected) <= programsList.Items.Count Then
+                    If Int(selected) < programsList.Items.Count Then
                         programsList.SelectedIndex = Int(selected)
                     End If
                 Else

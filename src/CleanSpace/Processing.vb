@@ -576,7 +576,7 @@ GATEout:
         Dim output As String = ""
 
         For i As Integer = 1 To howManyChars
-            Dim picker As Integer = r.Next(0, 35)
+            Dim picker As Integer = r.Next(0, 36)
             output = output + pool.Substring(picker, 1)
         Next
 
@@ -607,7 +607,7 @@ GATEout:
                 If levelOfOverwrite = "" Or IsNumeric(levelOfOverwrite) = False Then levelOfOverwrite = "1"
                 Dim sDel As New Process
                 sDel.StartInfo.FileName = getProgramSettingsDirectoryIn_AppDataRoaming() + "\sdelete.exe"
-                sDel.StartInfo.Arguments = "-p 30 -q " + Chr(34) + x + Chr(34)
+                sDel.StartInfo.Arguments = "-p " + levelOfOverwrite + " -q " + Chr(34) + x + Chr(34)
                 sDel.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
                 sDel.Start()
                 ' The external tool's exit code is not read. The caller therefore also checks
@@ -762,6 +762,7 @@ GATEout:
 
         Catch ex_sql1 As Exception
             recordError_forTeleportingLater(ex_sql1.Message, "processing SQL table data execute reader failure", "")
+            sqlConnection.Close()
             GoTo GATEout
         End Try
         sizeOfFileAfterReduction = sqlDataLenghtWaster
@@ -779,13 +780,14 @@ GATEout:
                 ' size counts as problematic.
                 problemDetected = True
                 sizeOfProblematicFiles = sqlDataLenghtWaster
-                sqlOutput = sqlOutput + "Can't delete because " + ex_sql2.Message + vbCrLf : GoTo GATEout
+                sqlOutput = sqlOutput + "Can't delete because " + ex_sql2.Message + vbCrLf : sqlConnection.Close() : GoTo GATEout
             End Try
             sizeOfFileDeleted = sqlDataLenghtWaster
         End If
 
         Try
             sqlCommand.Dispose()
+            sqlConnection.Close()
         Catch ex_sql3 As Exception
             recordError_forTeleportingLater(ex_sql3.Message, "processing SQL table dispose", "")
         End Try
@@ -1408,7 +1410,7 @@ GATEout:
             Catch ex3 As Exception
                 recordError_forTeleportingLater(ex3.Message, "delete value", rootKey + "\" + registrySubKey + "\" + registryItem)
                 problemDetected = True : sizeOfRegistryValueProblematic = sizeOfRegistryValueProblematic + Len(registryItem) : sizeOfRegistryValueProblematic = sizeOfRegistryValueProblematic + regValueSize
-                theOutput = theOutput + "Can't delete because " + ex3.Message : GoTo GATEout
+                theOutput = theOutput + "Can't delete because " + ex3.Message : subKey.Close() : GoTo GATEout
             End Try
             ' if value has been erased correctly
             sizeOfRegistryValueDeleted = sizeOfRegistryValueDeleted + Len(registryItem)
@@ -1417,6 +1419,7 @@ GATEout:
         Else
             ' no pairs are deleted
         End If
+        subKey.Close()
 
 GATEout:
         If Len(theOutput) > 0 Then theOutput = theOutput + vbCrLf
@@ -1861,8 +1864,8 @@ GATEout:
                 theOutput = theOutput + temp4
                 ' Each character of the restore point listing counts as 1 MiB. A 60-character
                 ' listing counts as 62,914,560.
-                sizeOfFileAfterReduction = sizeOfFileAfterReduction + (Len(temp4) * 1024 * 1024)
-                sizeOfFileDeleted = sizeOfFileDeleted + (Len(temp4) * 1024 * 1024)
+                sizeOfFileAfterReduction = sizeOfFileAfterReduction + (CLng(Len(temp4)) * 1024 * 1024)
+                sizeOfFileDeleted = sizeOfFileDeleted + (CLng(Len(temp4)) * 1024 * 1024)
             End If
         Else
             If translantArray(1) = "CLIPBOARD" Then
@@ -1873,7 +1876,7 @@ GATEout:
             If translantArray(1) = "SYSRESTORE" Then
                 Dim temp4 As String = getSysRestorePoints(False)
                 theOutput = theOutput + temp4
-                sizeOfFileAfterReduction = sizeOfFileAfterReduction + (Len(temp4) * 1024 * 1024)
+                sizeOfFileAfterReduction = sizeOfFileAfterReduction + (CLng(Len(temp4)) * 1024 * 1024)
             End If
         End If
 

@@ -47,6 +47,10 @@ Public Class PluginEditorTests
         Assert.Contains("'007' => '100',", File.ReadAllLines(Export() & "\index.revisions"))
         Dim englishText As String = Path.GetDirectoryName(GetType(PluginEditor).Assembly.Location) & "\lang\english.ini"
         Assert.Equal("History", sysCore.readINI("GROUP-TITLES", "History", englishText, ""))
+        ' A quote in a title would end the entry early, so it is left out, as in the groups.
+        WritePlugin(_plugins, "delta", "[GENERAL]", "UID=099", "TITLE=Dad's Player", "GROUPS-COUNT=0")
+        _editor.CheckBox8.Checked = True
+        Assert.Contains("'099' => 'Dads Player',", File.ReadAllLines(Export() & "\index.hash"))
     End Sub
 
     <Fact>
@@ -193,6 +197,10 @@ Public Class PluginEditorTests
             For Each page As Control In dialog.Controls
                 If page IsNot dialog.ButtonPanel Then Assert.False(client.IntersectsWith(page.Bounds), page.Name)
             Next
+            Dim count As Integer = dialog.Controls.Count
+            AddHandler dialog.FormClosing, Sub(sender, e) e.Cancel = True
+            dialog.Close()
+            Assert.Equal(count, dialog.Controls.Count)
         End Using
     End Sub
 

@@ -240,7 +240,14 @@ Public Class ProcessingTests
                 SetSetting("", "SecureDeletion-" & step1, "No")
             Next
             Assert.NotEqual("", Processing.securelyDeleteTheFile(Path.Combine(_dir, "missing.bin"), Nothing))
+            ' An sdelete.exe in the settings folder takes over, with the pass count of its setting.
+            File.WriteAllText(sysCore.getProgramSettingsDirectoryIn_AppDataRoaming() & "\sdelete.exe", "#!/bin/sh" & vbLf & "echo ""$@"" > " & _dir & "/args.txt" & vbLf)
+            Process.Start("chmod", "+x " & (sysCore.getProgramSettingsDirectoryIn_AppDataRoaming() & "\sdelete.exe").Replace("\", "/")).WaitForExit()
+            SetSetting("", "SDelete-Level", "3")
+            Assert.Equal("", Processing.securelyDeleteTheFile(Path.Combine(_dir, "x.bin"), Nothing))
+            Assert.StartsWith("-p 3 -q ", File.ReadAllText(Path.Combine(_dir, "args.txt")))
         Finally
+            File.Delete(sysCore.getProgramSettingsDirectoryIn_AppDataRoaming() & "\sdelete.exe")
             File.Delete(sysCore.getProgramSettingsDirectoryIn_AppDataRoaming() & "\settings.ini")
         End Try
     End Sub

@@ -17,6 +17,11 @@ Public Class StartTests
             For Each onWelcome As Control In New Control() {form.Button1, form.Button6, form.Button12, form.newsline}
                 Assert.Same(form.Panel_Welcome, onWelcome.Parent)
             Next
+            Dim count As Integer = form.Controls.Count
+            AddHandler form.FormClosing, Sub(sender, e) e.Cancel = True
+            form.Show()
+            form.Close()
+            Assert.Equal(count, form.Controls.Count)
         Finally
             form.Dispose()
         End Try

@@ -6,7 +6,7 @@ Partial Class CleanerForm
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponent() Handles Me.FormClosing
+    Private Sub InitializeComponent()
         Me.HeaderPanel = New System.Windows.Forms.Panel()
         Me.ContactLabel = New System.Windows.Forms.Label()
         Me.FooterLabel = New System.Windows.Forms.Label()

@@ -107,10 +107,10 @@ Partial Class CleanerForm
     Private _cleanupTimer As New System.Windows.Forms.Timer()
     Private _cleanupStopwatch As New Stopwatch()
 
-    Public Declare Auto Function QueryRecycleBin Lib "shell32" Alias "SHQueryRecycleBinA" (ByRef rootPath As String, ByRef info As RecycleBinStatus) As Long
-    Public Declare Auto Function QueryRecycleBin Lib "shell32" Alias "SHQueryRecycleBinA" (ByRef rootPath As String, ByRef info As RecycleBinDetails) As Long
-    Public Declare Auto Function EmptyRecycleBin Lib "shell32" Alias "SHEmptyRecycleBinA" (ByVal hwnd As Integer, ByRef rootPath As String, ByVal flags As Integer) As Long
-    Public Declare Auto Function UpdateRecycleBinIcon Lib "shell32" Alias "SHUpdateRecycleBinIcon" () As Long
+    Public Declare Ansi Function QueryRecycleBin Lib "shell32" Alias "SHQueryRecycleBinA" (ByVal rootPath As String, ByRef info As RecycleBinStatus) As Integer
+    Public Declare Ansi Function QueryRecycleBin Lib "shell32" Alias "SHQueryRecycleBinA" (ByVal rootPath As String, ByRef info As RecycleBinDetails) As Integer
+    Public Declare Ansi Function EmptyRecycleBin Lib "shell32" Alias "SHEmptyRecycleBinA" (ByVal hwnd As IntPtr, ByVal rootPath As String, ByVal flags As Integer) As Integer
+    Public Declare Auto Function UpdateRecycleBinIcon Lib "shell32" Alias "SHUpdateRecycleBinIcon" () As Integer
 
     Public Sub New()
         InitializeComponent()
