@@ -231,6 +231,7 @@ Public Class ProcessingTests
         Next
         SetSetting("", "WriteRandomCharactersToRandomPlaces-Level", "100")
         SetSetting("", "OverwriteContent-Level", "2")
+        Dim sdelete As String = sysCore.getProgramSettingsDirectoryIn_AppDataRoaming() & "\sdelete.exe"
         Try
             Dim secret As String = Touch("secret.bin", 60000)
             Assert.Equal("", Processing.securelyDeleteTheFile(secret, Nothing))
@@ -241,13 +242,13 @@ Public Class ProcessingTests
             Next
             Assert.NotEqual("", Processing.securelyDeleteTheFile(Path.Combine(_dir, "missing.bin"), Nothing))
             ' An sdelete.exe in the settings folder takes over, with the pass count of its setting.
-            File.WriteAllText(sysCore.getProgramSettingsDirectoryIn_AppDataRoaming() & "\sdelete.exe", "#!/bin/sh" & vbLf & "echo ""$@"" > " & _dir & "/args.txt" & vbLf)
-            Process.Start("chmod", "+x " & (sysCore.getProgramSettingsDirectoryIn_AppDataRoaming() & "\sdelete.exe").Replace("\", "/")).WaitForExit()
+            File.WriteAllText(sdelete, "#!/bin/sh" & vbLf & "echo ""$@"" > " & _dir & "/args.txt" & vbLf)
+            Process.Start("chmod", "+x " & sdelete.Replace("\", "/")).WaitForExit()
             SetSetting("", "SDelete-Level", "3")
             Assert.Equal("", Processing.securelyDeleteTheFile(Path.Combine(_dir, "x.bin"), Nothing))
             Assert.StartsWith("-p 3 -q ", File.ReadAllText(Path.Combine(_dir, "args.txt")))
         Finally
-            File.Delete(sysCore.getProgramSettingsDirectoryIn_AppDataRoaming() & "\sdelete.exe")
+            File.Delete(sdelete)
             File.Delete(sysCore.getProgramSettingsDirectoryIn_AppDataRoaming() & "\settings.ini")
         End Try
     End Sub
