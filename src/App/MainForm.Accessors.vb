@@ -1,7 +1,7 @@
 Namespace App
 Partial Public Class MainForm
 
-    ' InitializeControls (MainForm.2.vb) creates and lays out the controls through these accessors.
+    ' InitializeControls (MainForm.Layout.vb) creates and lays out the controls through these accessors.
     ' Each reaches the control field of MainForm.vb that it names: PanelN is the N-th Panel_* page
     ' in order of declaration, CheckBox1 is checkBox1 and LinkLabel2 is the newsline link.
 
