@@ -169,8 +169,7 @@ Module Processing
                     ' empty item.
                     If onDeleteCommandLineElements(0) = "REPEATER" Then
                         If onDeleteCommandLineElements(1) = "OFF" Then
-                            Dim erraaa() As String = {""}
-                            repeaterArray = erraaa
+                            repeaterArray = {""}
                         End If
                         If onDeleteCommandLineElements(1) = "NUMBERS" Then
                             ' NUMBERS from to is inclusive: "REPEATER NUMBERS 1 3" gives "1", "2",
@@ -231,9 +230,9 @@ GATEout:
 
         Dim output As ULong = 0
         Try
-            Dim theFile3 As New StreamReader(getProgramSettingsDirectoryIn_AppDataRoaming() + "\stats.txt")
-            Do While theFile3.Peek <> -1
-                Dim aLine As String = theFile3.ReadLine()
+            Dim statsFile As New StreamReader(getProgramSettingsDirectoryIn_AppDataRoaming() + "\stats.txt")
+            Do While statsFile.Peek <> -1
+                Dim aLine As String = statsFile.ReadLine()
 
                 ' Only DAILY lines start with "DATE-". The START entries (DAY, DAY-UNIX,
                 ' INFORMATION) never match, so they are not summed.
@@ -247,10 +246,7 @@ GATEout:
                     End If
                 End If
             Loop
-            theFile3.Close()
-            theFile3 = Nothing
-
-            output = CDec(Int(CDec(output)))
+            statsFile.Close()
         Catch ex As Exception
             recordError_forTeleportingLater(ex.Message, "error reading from stats file", getProgramSettingsDirectoryIn_AppDataRoaming() + "\stats.txt")
             Return 0
@@ -440,9 +436,9 @@ GATEout:
     ''' </summary>
     Private Sub recordError_forTeleportingLater(ByVal exMessage As String, ByVal errorText As String, ByVal itemInQuestion As String)
         Try
-            Dim featherFile As New StreamWriter(getProgramSettingsDirectoryIn_AppDataRoaming() + "\errors.txt", True)
-            featherFile.WriteLine(exMessage + "<=>" + errorText + "<=>" + itemInQuestion)
-            featherFile.Close()
+            Dim errorsFile As New StreamWriter(getProgramSettingsDirectoryIn_AppDataRoaming() + "\errors.txt", True)
+            errorsFile.WriteLine(exMessage + "<=>" + errorText + "<=>" + itemInQuestion)
+            errorsFile.Close()
         Catch ex As Exception
         End Try
     End Sub
@@ -457,7 +453,7 @@ GATEout:
         If level = "" Or IsNumeric(level) = False Then level = "5"
         ' The level is the share of the file length, in percent, that is overwritten with random
         ' bytes. The default is 5.
-        Dim leveeel As Integer = Int(level)
+        Dim levelPercent As Integer = Int(level)
 #End Region
         Try
 
@@ -467,7 +463,7 @@ GATEout:
             Dim forFlush As Long = 0
             ' Example: a 10,000-byte file at level 5 gets 500 random writes. Positions can repeat,
             ' so fewer distinct bytes may change. There is always at least one write.
-            Dim countWriting As Long = Int(fileLen / 100 * leveeel)
+            Dim countWriting As Long = Int(fileLen / 100 * levelPercent)
             If countWriting < 1 Then countWriting = 1
             For i As Integer = 1 To countWriting
                 forFlush = forFlush + 1
@@ -479,7 +475,7 @@ GATEout:
                     ' dataBlock is one percent of the write count, so i / dataBlock is the
                     ' percentage done. Example: 102,400 writes give a dataBlock of 1,024, and the
                     ' first update at write 51,201 shows 50%.
-                    Dim dataBlock As Long = Int(fileLen / 100 * leveeel) / 100
+                    Dim dataBlock As Long = Int(fileLen / 100 * levelPercent) / 100
                     If progressLabel IsNot Nothing Then progressLabel.Text = filePath + " - " + CStr(Int(i / dataBlock)) + "%"
                     forFlush = 0
                     ' This runs on the UI thread. Pumping messages here is what lets a Stop click
@@ -637,25 +633,25 @@ GATEout:
             ' Truncation opens the file for writing without append, which cuts it to zero length
             ' after the overwrite passes.
             If sGet("SecureDeletion-EmptyFileContentAfterOverwrite", "") = "Yes" Then
-                Dim aaa As StreamWriter
+                Dim truncatingWriter As StreamWriter
                 Try
-                    aaa = New StreamWriter(x, False)
-                    aaa.Close()
+                    truncatingWriter = New StreamWriter(x, False)
+                    truncatingWriter.Close()
                 Catch ex As Exception
                     Return ex.Message
                 End Try
             End If
             If sGet("SecureDeletion-Rename2random", "") = "Yes" Then
                 Try
-                    Dim gNN As String = generateRandomName(Len(System.IO.Path.GetFileName(x)))
+                    Dim randomName As String = generateRandomName(Len(System.IO.Path.GetFileName(x)))
                     Dim p As String = System.IO.Path.GetDirectoryName(x)
                     ' GetDirectoryName of a file in a drive root already ends in a backslash, so
                     ' one is added only when missing.
                     If p.Substring(p.Length - 1) <> "\" Then p = p + "\"
-                    Rename(x, p + gNN)
+                    Rename(x, p + randomName)
                     ' The path is updated so that the timestamp and delete steps act on the
                     ' renamed file.
-                    x = p + gNN
+                    x = p + randomName
                 Catch ex As Exception
                     Return ex.Message
                 End Try
@@ -700,7 +696,7 @@ GATEout:
         If globalProcessingInterruptionFlag_STOP_NOW = True Then GoTo GATEout
         If checkFile(tableFilePath) = False Then GoTo GATEout
 
-        Dim sqlConnection As Object = Nothing
+        Dim sqlConnection As SQLiteConnection = Nothing
         Try
             sqlConnection = New SQLiteConnection
             sqlConnection.ConnectionString = "Data Source=" + tableFilePath + ";"
@@ -857,9 +853,9 @@ GATEout:
             ' GetTempPath ends in a backslash, which is removed so that rules can write
             ' "%TMP%\...".
             If output.IndexOf("%TMP%") > -1 Then output = output.Replace("%TMP%", Path.GetTempPath.Remove(Path.GetTempPath.Length - 1))
-            If output.IndexOf("%RPT%") > -1 Then output = output.Replace("%RPT%", repeaterCurrentItem.ToString)
+            If output.IndexOf("%RPT%") > -1 Then output = output.Replace("%RPT%", repeaterCurrentItem)
             ' %S% becomes the system drive letter alone, for example "C".
-            If output.IndexOf("%S%") > -1 Then output = output.Replace("%S%", Environment.SystemDirectory.Substring(0, 1).ToString)
+            If output.IndexOf("%S%") > -1 Then output = output.Replace("%S%", Environment.SystemDirectory.Substring(0, 1))
             If output.IndexOf("%SKYPE%") > -1 Then output = output.Replace("%SKYPE%", getSkypeDefaultAccount())
             If output.IndexOf("%SKYPE_WSTORE%") > -1 Then output = output.Replace("%SKYPE_WSTORE%", getSkypeDefaultAccount_4WindowsStore())
             If output.IndexOf("%VIBER%") > -1 Then output = output.Replace("%VIBER%", getViberDefaultAccount())
@@ -896,8 +892,7 @@ GATEout:
         Dim output As String = ""
 
         Try
-            Dim sqlConnection As Object = Nothing
-            sqlConnection = New SQLiteConnection
+            Dim sqlConnection As New SQLiteConnection
             sqlConnection.ConnectionString = "Data Source=" + pathToDb + ";"
             sqlConnection.Open()
 
@@ -929,7 +924,6 @@ GATEout:
             Dim nl As Xml.XmlNodeList = xmlDokument.GetElementsByTagName("Default")
             ' When there are several Default elements, the last one wins.
             For i = 0 To nl.Count - 1
-                nl(i).ChildNodes.Item(0).InnerText.Trim()
                 out = nl(i).ChildNodes.Item(0).InnerText.Trim()
             Next
         Catch ex As Exception
@@ -964,7 +958,6 @@ GATEout:
             xmlDokument.Load(f2)
             Dim nl2 As Xml.XmlNodeList = xmlDokument.GetElementsByTagName("Default")
             For i = 0 To nl2.Count - 1
-                nl2(i).ChildNodes.Item(0).InnerText.Trim()
                 outt = nl2(i).ChildNodes.Item(0).InnerText.Trim()
             Next
         Catch ex As Exception
@@ -1070,7 +1063,7 @@ GATEout:
 
         If checkFolder(pathOfTheFolderToVisit) = False Then GoTo GATEout
 
-        Dim u1 As Integer = Len(pathOfTheFolderToVisit)
+        Dim pathLength As Integer = Len(pathOfTheFolderToVisit)
 
         ' 1st for cycle - CZ => vyhledavani adresaru dle podminky)
         Try
@@ -1088,8 +1081,7 @@ GATEout:
                             Next
                         End If
                         If isTHEfolderNOTfitting = False Then
-                            Dim temp As New Tuple(Of String, String, Int64, Int64, Int64)("", "", 0, 0, 0)
-                            temp = processingONDELETE_folders(deleteOn, progressLabel, progressDataLabel, False, {"FOLDERS", recursionON_OFF, foldersCondsINCLUDING, foldersCondsEXCLUDING, filesCondsINcluding, filesCondsEXCLUDING, foundedFolder})
+                            Dim temp As Tuple(Of String, String, Int64, Int64, Int64) = processingONDELETE_folders(deleteOn, progressLabel, progressDataLabel, False, {"FOLDERS", recursionON_OFF, foldersCondsINCLUDING, foldersCondsEXCLUDING, filesCondsINcluding, filesCondsEXCLUDING, foundedFolder})
                             theOutput = theOutput + temp.Item1
                             problemsList = problemsList + temp.Item2
                             sizeOfFolderAfterReduction = sizeOfFolderAfterReduction + temp.Item3
@@ -1106,13 +1098,12 @@ GATEout:
         End Try
 
         ' 2nd for cycle folders - a.k.a deleting the files in the folders
-        Dim temp1A As New Tuple(Of String, String, Int64, Int64, Int64)("", "", 0, 0, 0)
-        temp1A = processingONDELETE_FilesInOneFolder(deleteOn, progressLabel, progressDataLabel, {"FOLDER", filesCondsINcluding, filesCondsEXCLUDING, pathOfTheFolderToVisit})
-        theOutput = theOutput + temp1A.Item1
-        problemsList = problemsList + temp1A.Item2
-        sizeOfFolderAfterReduction = sizeOfFolderAfterReduction + temp1A.Item3
-        sizeOfFolderDeleted = sizeOfFolderDeleted + temp1A.Item4
-        sizeOfProblematicFiles = sizeOfProblematicFiles + temp1A.Item5
+        Dim filesResult As Tuple(Of String, String, Int64, Int64, Int64) = processingONDELETE_FilesInOneFolder(deleteOn, progressLabel, progressDataLabel, {"FOLDER", filesCondsINcluding, filesCondsEXCLUDING, pathOfTheFolderToVisit})
+        theOutput = theOutput + filesResult.Item1
+        problemsList = problemsList + filesResult.Item2
+        sizeOfFolderAfterReduction = sizeOfFolderAfterReduction + filesResult.Item3
+        sizeOfFolderDeleted = sizeOfFolderDeleted + filesResult.Item4
+        sizeOfProblematicFiles = sizeOfProblematicFiles + filesResult.Item5
 
         ' The folder named in the rule is never removed, only the subfolders below it that end up
         ' empty.
@@ -1127,15 +1118,15 @@ GATEout:
             End Try
             If filesCountInFolder = 1 Then
                 ' An empty folder counts as the length of its path.
-                sizeOfFolderAfterReduction = sizeOfFolderAfterReduction + u1
+                sizeOfFolderAfterReduction = sizeOfFolderAfterReduction + pathLength
                 If deleteOn = True Then
                     Try
                         SetAttr(pathOfTheFolderToVisit, FileAttribute.Normal) : RmDir(pathOfTheFolderToVisit)
                     Catch ex As Exception
                         recordError_forTeleportingLater(ex.Message, "setattr + rmdir ", pathOfTheFolderToVisit)
-                        sizeOfProblematicFiles = sizeOfProblematicFiles + u1 : problemsList = problemsList + pathOfTheFolderToVisit + " - Can't delete because " + ex.Message + vbCrLf : GoTo GATEout
+                        sizeOfProblematicFiles = sizeOfProblematicFiles + pathLength : problemsList = problemsList + pathOfTheFolderToVisit + " - Can't delete because " + ex.Message + vbCrLf : GoTo GATEout
                     End Try
-                    sizeOfFolderDeleted = sizeOfFolderDeleted + u1 : theOutput = theOutput + pathOfTheFolderToVisit + " Deleted OK" + vbCrLf
+                    sizeOfFolderDeleted = sizeOfFolderDeleted + pathLength : theOutput = theOutput + pathOfTheFolderToVisit + " Deleted OK" + vbCrLf
                 Else
                     theOutput = theOutput + pathOfTheFolderToVisit + " Empty. Ready for deletion." + vbCrLf
                 End If
@@ -1251,7 +1242,7 @@ GATEout:
             problemDetected = True : theOutput = theOutput + "Can't get file length because " + ex.Message : GoTo GATEout
         End Try
 
-        fileLenght = Int(fileLenght + Len(pathToFile))
+        fileLenght = fileLenght + Len(pathToFile)
 
         sizeOfFileAfterReduction = fileLenght
         theOutput = theOutput + "(" + fileLenght.ToString + " bytes) "
@@ -1395,7 +1386,7 @@ GATEout:
 
         sizeOfRegistryValueAtfterReduction = sizeOfRegistryValueAtfterReduction + regValueSize
         sizeOfRegistryValueAtfterReduction = sizeOfRegistryValueAtfterReduction + Len(registryItem)
-        theOutput = theOutput + regValueKind.ToString + " " + Int(regValueSize + Len(registryItem)).ToString + " bytes, "
+        theOutput = theOutput + regValueKind.ToString + " " + (regValueSize + Len(registryItem)).ToString + " bytes, "
 
         If regValueKind = RegistryValueKind.String Or regValueKind = RegistryValueKind.ExpandString Or regValueKind = RegistryValueKind.MultiString Then theOutput = theOutput + " value: """ + regValuecontent + """ " Else theOutput = theOutput + " value have non-printable format "
         'ERASES ONLY A SINGLE REGISTRY ITEM xxx OF A SUBKEY
@@ -1479,24 +1470,24 @@ GATEout:
             Dim EachValueNameInKey() As String = sKey.GetValueNames
             For Each va As String In EachValueNameInKey
 
-                Dim kolikateVsechANDkolikateVylouceno As Integer = 0
+                Dim skipFlag As Integer = 0
 
                 ' The flag 0 means take the value and 1 means skip it. With no include list, every
                 ' value is taken. Exclusion is checked last, so it always wins.
                 If includeCommandS.Length = 0 Then
-                    kolikateVsechANDkolikateVylouceno = 0
+                    skipFlag = 0
                 Else
-                    kolikateVsechANDkolikateVylouceno = 1
+                    skipFlag = 1
                     For Each contentOf_KeysToBeIncluded In includeCommandS
-                        If va.IndexOf(contentOf_KeysToBeIncluded) > -1 Then kolikateVsechANDkolikateVylouceno = 0
+                        If va.IndexOf(contentOf_KeysToBeIncluded) > -1 Then skipFlag = 0
                     Next
                 End If
                 If excludeCommandS.Length > 0 Then
                     For Each contentOf_KeysToBeExcluded In excludeCommandS
-                        If va.IndexOf(contentOf_KeysToBeExcluded) > -1 Then kolikateVsechANDkolikateVylouceno = 1
+                        If va.IndexOf(contentOf_KeysToBeExcluded) > -1 Then skipFlag = 1
                     Next
                 End If
-                If kolikateVsechANDkolikateVylouceno = 0 Then
+                If skipFlag = 0 Then
                     Array.Resize(allKeys_matchedAccordingToScanCondsInFindings, allKeys_matchedAccordingToScanCondsInFindings.Length + 1)
                     ' Backslashes in value names are encoded as "{YS}". This keeps REGPAIR from
                     ' splitting on them.
@@ -1579,23 +1570,22 @@ GATEout:
             Dim subKey As RegistryKey = actualNode.OpenSubKey(p_working, True)
             Dim EachSubKeyInKey() As String = subKey.GetSubKeyNames
             For Each subb As String In EachSubKeyInKey
-                Dim kolikateVsechANDkolikateVylouceno As Integer
+                Dim skipFlag As Integer
                 If Len(includeTHESEKeys) = 0 Then
-                    kolikateVsechANDkolikateVylouceno = 0
+                    skipFlag = 0
                 Else
-                    kolikateVsechANDkolikateVylouceno = 1
+                    skipFlag = 1
                     For Each contentOf_subKeysToBeIncluded In includeCommandS
-                        If subb.IndexOf(contentOf_subKeysToBeIncluded) > -1 Then kolikateVsechANDkolikateVylouceno = 0
+                        If subb.IndexOf(contentOf_subKeysToBeIncluded) > -1 Then skipFlag = 0
                     Next
                 End If
                 If Len(excludeTHESEkeys) > 0 Then
                     For Each contentOf_subKeysToBeExcluded In excludeCommandS
-                        If subb.IndexOf(contentOf_subKeysToBeExcluded) > -1 Then kolikateVsechANDkolikateVylouceno = 1
+                        If subb.IndexOf(contentOf_subKeysToBeExcluded) > -1 Then skipFlag = 1
                     Next
                 End If
-                If kolikateVsechANDkolikateVylouceno = 0 Then
-                    Dim temp As New Tuple(Of String, String, Int64, Int64, Int64)("", "", 0, 0, 0)
-                    temp = processingONDELETE_registryTree(deleteOn, progressLabel, {"REGTREE", includeTHESEKeys, excludeTHESEkeys, recursionON_OFF, rootPATHofThisSubtree, rooty + "\" + p_working + "\" + subb})
+                If skipFlag = 0 Then
+                    Dim temp As Tuple(Of String, String, Int64, Int64, Int64) = processingONDELETE_registryTree(deleteOn, progressLabel, {"REGTREE", includeTHESEKeys, excludeTHESEkeys, recursionON_OFF, rootPATHofThisSubtree, rooty + "\" + p_working + "\" + subb})
                     theOutput = theOutput + temp.Item1
                     problemsList = problemsList + temp.Item2
                     sizeOfRegistryAtfterReduction = sizeOfRegistryAtfterReduction + temp.Item3
@@ -1605,16 +1595,15 @@ GATEout:
             Next
 
             ' 2 GOING THROUGH ALL VALUES OF THE CURRENT KEY
-            Dim temp4 As New Tuple(Of String, String, Int64, Int64, Int64)("", "", 0, 0, 0)
             ' The values of each visited key are filtered by elements 3 and 4 of the REGTREE
             ' command. They are passed here as the include and exclude lists of REGFOLDER, which
             ' applies "ALL" and "NONE" to them.
-            temp4 = processingONDELETE_registryPairsInOneFolder(deleteOn, progressLabel, {"REGFOLDER", recursionON_OFF, rootPATHofThisSubtree, currentNodeKey})
-            theOutput = theOutput + temp4.Item1
-            problemsList = problemsList + temp4.Item2
-            sizeOfRegistryAtfterReduction = sizeOfRegistryAtfterReduction + temp4.Item3
-            sizeOfRegistryDeleted = sizeOfRegistryDeleted + temp4.Item4
-            sizeOfRegistryProblematic = sizeOfRegistryProblematic + temp4.Item5
+            Dim valuesResult As Tuple(Of String, String, Int64, Int64, Int64) = processingONDELETE_registryPairsInOneFolder(deleteOn, progressLabel, {"REGFOLDER", recursionON_OFF, rootPATHofThisSubtree, currentNodeKey})
+            theOutput = theOutput + valuesResult.Item1
+            problemsList = problemsList + valuesResult.Item2
+            sizeOfRegistryAtfterReduction = sizeOfRegistryAtfterReduction + valuesResult.Item3
+            sizeOfRegistryDeleted = sizeOfRegistryDeleted + valuesResult.Item4
+            sizeOfRegistryProblematic = sizeOfRegistryProblematic + valuesResult.Item5
             subKey.Close()
         Catch ex As Exception
             recordError_forTeleportingLater(ex.Message, "reg visit subfolders - open sub key failed", rooty + "\" + p_working)
@@ -1626,8 +1615,8 @@ GATEout:
         ' comparison is exact and case-sensitive, so any other spelling of the RecentDocs path is
         ' deleted.
         If currentNodeKey <> "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\RecentDocs" And Len(includeTHESEKeys) = 0 And Len(excludeTHESEkeys) = 0 Then
-            Dim f1 As Integer = Len(currentNodeKey)
-            sizeOfRegistryAtfterReduction = sizeOfRegistryAtfterReduction + f1
+            Dim keyPathLength As Integer = Len(currentNodeKey)
+            sizeOfRegistryAtfterReduction = sizeOfRegistryAtfterReduction + keyPathLength
             If deleteOn = True Then
                 Try
                     ' The parent path is the working path minus its last segment. For a key
@@ -1635,7 +1624,6 @@ GATEout:
                     ' this Substring gets a length of -1 and throws. Such a key is then reported
                     ' as a problem instead of being deleted.
                     Dim parentNodeStr As String = p_working.Substring(0, Len(p_working) - Len(currentNodeKey_last) - 1)
-                    Dim s1() As String = parentNodeStr.Split("\")
 
                     Dim parentNode As RegistryKey = actualNode.OpenSubKey(parentNodeStr, True)
                     ' Subkeys were handled by the recursion above, so this delete runs bottom-up.
@@ -1646,10 +1634,10 @@ GATEout:
                     parentNode.Close()
                 Catch ex As Exception
                     recordError_forTeleportingLater(ex.Message, "delete sub key", rooty + "\" + p_working)
-                    sizeOfRegistryProblematic = sizeOfRegistryProblematic + f1 : problemsList = problemsList + currentNodeKey + " - Can't delete because " + ex.Message + vbCrLf
+                    sizeOfRegistryProblematic = sizeOfRegistryProblematic + keyPathLength : problemsList = problemsList + currentNodeKey + " - Can't delete because " + ex.Message + vbCrLf
                     GoTo GATEout
                 End Try
-                sizeOfRegistryDeleted = sizeOfRegistryDeleted + f1 : theOutput = theOutput + currentNodeKey + " - Deleted OK" + vbCrLf
+                sizeOfRegistryDeleted = sizeOfRegistryDeleted + keyPathLength : theOutput = theOutput + currentNodeKey + " - Deleted OK" + vbCrLf
             Else
                 theOutput = theOutput + currentNodeKey + " - Ready for deletion" + vbCrLf
             End If
@@ -1685,13 +1673,13 @@ GATEout:
 
         Dim currentIniValue As String = readINI(iniSection, iniKey, iniFilePath, "")
 
-        Dim fileLenght As Int64 = Len(currentIniValue)
+        Dim valueLength As Int64 = Len(currentIniValue)
         ' In VB, And binds tighter than Or. So an entry is skipped when its value is empty, or
         ' when it already equals a non-empty target value.
-        If fileLenght = 0 Or currentIniValue = iniWhatToCompareBefore And Len(iniWhatToCompareBefore) > 0 Then theOutput = "" : GoTo GATEout
+        If valueLength = 0 Or currentIniValue = iniWhatToCompareBefore And Len(iniWhatToCompareBefore) > 0 Then theOutput = "" : GoTo GATEout
 
-        iniLineSizeAtfterReduction = fileLenght
-        theOutput = theOutput + " [" + iniSection + "] " + iniKey + "=" + currentIniValue + " (" + fileLenght.ToString + " bytes) "
+        iniLineSizeAtfterReduction = valueLength
+        theOutput = theOutput + " [" + iniSection + "] " + iniKey + "=" + currentIniValue + " (" + valueLength.ToString + " bytes) "
 
         If deleteOn = True Then
             Try
@@ -1700,10 +1688,10 @@ GATEout:
             Catch ex As Exception
                 recordError_forTeleportingLater(ex.Message, "write ini", iniFilePath)
                 problemDetected = True
-                iniLineSizeProblematic = fileLenght
+                iniLineSizeProblematic = valueLength
                 theOutput = theOutput + "Can't write ini because " + ex.Message : GoTo GATEout
             End Try
-            iniLineSizeDeleted = fileLenght : theOutput = theOutput + "Deleted OK"
+            iniLineSizeDeleted = valueLength : theOutput = theOutput + "Deleted OK"
         Else
             ' when nothing should be deleted
         End If
@@ -1756,7 +1744,7 @@ GATEout:
         Dim sqlDataLenghtWaster As Int64 = 0
         Dim filter_condition As String = ""
 
-        Dim sqlConnection As Object = Nothing
+        Dim sqlConnection As SQLiteConnection = Nothing
         Try
             sqlConnection = New SQLiteConnection
             sqlConnection.ConnectionString = "Data Source=" + filePath + ";"
@@ -1767,8 +1755,7 @@ GATEout:
         End Try
 
         Try
-            Dim sqlCommand As Object = New SQLiteCommand
-            sqlCommand = sqlConnection.CreateCommand()
+            Dim sqlCommand As SQLiteCommand = sqlConnection.CreateCommand()
             sqlCommand.CommandText = "SELECT * FROM moz_bookmarks where fk>0"
             Dim data As SQLiteDataReader = sqlCommand.ExecuteReader()
             Do While data.Read
@@ -1816,7 +1803,7 @@ GATEout:
         End If
 
         Try
-            sqlConnection.close()
+            sqlConnection.Close()
         Catch ex As Exception
             recordError_forTeleportingLater(ex.Message, "special firefox closing sql", filePath)
         End Try
@@ -1840,12 +1827,12 @@ GATEout:
         ' deleting clipboard content
         If deleteOn = True Then
             If translantArray(1) = "CLIPBOARD" Then
-                Dim temp3 As String = getClipboardContents()
-                theOutput = theOutput + temp3
+                Dim clipboardText As String = getClipboardContents()
+                theOutput = theOutput + clipboardText
                 ' The clipboard size is the length of the description text built below, headers
                 ' included.
-                sizeOfFileAfterReduction = sizeOfFileAfterReduction + Len(temp3)
-                sizeOfFileDeleted = sizeOfFileDeleted + Len(temp3)
+                sizeOfFileAfterReduction = sizeOfFileAfterReduction + Len(clipboardText)
+                sizeOfFileDeleted = sizeOfFileDeleted + Len(clipboardText)
                 Clipboard.Clear()
             End If
             If translantArray(1) = "RECYCLE" Then
@@ -1860,23 +1847,23 @@ GATEout:
                 End If
             End If
             If translantArray(1) = "SYSRESTORE" Then
-                Dim temp4 As String = getSysRestorePoints(True)
-                theOutput = theOutput + temp4
+                Dim restorePoints As String = getSysRestorePoints(True)
+                theOutput = theOutput + restorePoints
                 ' Each character of the restore point listing counts as 1 MiB. A 60-character
                 ' listing counts as 62,914,560.
-                sizeOfFileAfterReduction = sizeOfFileAfterReduction + (CLng(Len(temp4)) * 1024 * 1024)
-                sizeOfFileDeleted = sizeOfFileDeleted + (CLng(Len(temp4)) * 1024 * 1024)
+                sizeOfFileAfterReduction = sizeOfFileAfterReduction + (CLng(Len(restorePoints)) * 1024 * 1024)
+                sizeOfFileDeleted = sizeOfFileDeleted + (CLng(Len(restorePoints)) * 1024 * 1024)
             End If
         Else
             If translantArray(1) = "CLIPBOARD" Then
-                Dim temp3 As String = getClipboardContents()
-                theOutput = theOutput + temp3
-                sizeOfFileAfterReduction = sizeOfFileAfterReduction + Len(temp3)
+                Dim clipboardText As String = getClipboardContents()
+                theOutput = theOutput + clipboardText
+                sizeOfFileAfterReduction = sizeOfFileAfterReduction + Len(clipboardText)
             End If
             If translantArray(1) = "SYSRESTORE" Then
-                Dim temp4 As String = getSysRestorePoints(False)
-                theOutput = theOutput + temp4
-                sizeOfFileAfterReduction = sizeOfFileAfterReduction + (CLng(Len(temp4)) * 1024 * 1024)
+                Dim restorePoints As String = getSysRestorePoints(False)
+                theOutput = theOutput + restorePoints
+                sizeOfFileAfterReduction = sizeOfFileAfterReduction + (CLng(Len(restorePoints)) * 1024 * 1024)
             End If
         End If
 
@@ -1939,7 +1926,7 @@ GATEout:
     End Function
     Private Function getClipboardContents() As String
         Dim output As String = ""
-        If Clipboard.ContainsText() Then output = output + "Clipboard contains text:" + vbCrLf + Clipboard.GetText().ToString + vbCrLf
+        If Clipboard.ContainsText() Then output = output + "Clipboard contains text:" + vbCrLf + Clipboard.GetText() + vbCrLf
         If Clipboard.ContainsImage() Then output = output + "Clipboard contains some image" + vbCrLf
         If Clipboard.ContainsFileDropList() Then
             output = output + "Clipboard contains file list:" + vbCrLf
@@ -1964,13 +1951,13 @@ GATEout:
     Private Function processingONDELETE_run(ByVal deleteOn As Boolean, ByVal exe2run As String, ByVal args As String) As Tuple(Of String, String, Int64, Int64, Int64)
         If deleteOn = True Then
             Try
-                Dim sDel As New Process
-                sDel.StartInfo.FileName = exe2run
-                sDel.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
-                sDel.StartInfo.Arguments = args
-                sDel.Start()
-                sDel.WaitForExit()
-                sDel.Close()
+                Dim program As New Process
+                program.StartInfo.FileName = exe2run
+                program.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
+                program.StartInfo.Arguments = args
+                program.Start()
+                program.WaitForExit()
+                program.Close()
             Catch ex As Exception
                 recordError_forTeleportingLater(ex.Message, "run exe failed", exe2run + " " + args)
             End Try
