@@ -1,9 +1,3 @@
-Imports System.IO
-Imports sysdrawing = System.Drawing.Color
-Imports Microsoft.Win32
-Imports System.Security.AccessControl
-Imports System.Data.SQLite
-
 Namespace CleanSpace
 Partial Public Class PluginEditor
     Inherits System.Windows.Forms.Form

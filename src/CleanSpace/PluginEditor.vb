@@ -1,6 +1,4 @@
-Imports System.Data.SQLite
 Imports System.IO
-Imports System.Security.AccessControl
 
 Namespace CleanSpace
 Partial Public Class PluginEditor
@@ -58,7 +56,7 @@ Partial Public Class PluginEditor
         Me.Icon = System.Drawing.Icon.ExtractAssociatedIcon(Application.ExecutablePath)
         Me.Text = JupiterSettings.softwareTitle & " " & sysCore.getApplicationVersion(True) & " / " & arch
         Dim a As System.Reflection.Assembly = Me.GetType.Assembly
-        Dim resName As String = a.GetName().Name.ToString()
+        Dim resName As String = a.GetName().Name
         Dim stream = a.GetManifestResourceStream(resName & ".CommandsLIST.txt")
         Dim reader = New StreamReader(stream)
         commandsList.Text = reader.ReadToEnd
@@ -145,7 +143,7 @@ Partial Public Class PluginEditor
                 ' An empty family box means no family filter. Otherwise the family must match
                 ' exactly.
                 If Len(ComboBox2.Text) > 0 Then
-                    If ComboBox2.Text <> family.ToString() Then
+                    If ComboBox2.Text <> family Then
                         putToFileList = False
                     End If
                 Else
